@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Partial Module c_m_00_kango_
+Partial Public Module c_m_00_kango_
 
     ''' <summary>
     ''' Builds one practice question for the 98th exam, selected by mm. The com argument picks how

@@ -2,7 +2,7 @@
 ''' Sends a question request to the bank for the session named by mm. The first two digits pick the
 ''' session, and each range runs from x001 to x120.
 ''' </summary>
-Module c_m_01_kaigo
+Public Module c_m_01_kaigo
     Public Siken_no As Long   '試験名＿開催日
     Public Siken_naiyo As String     '試験内容
     Public Siken_Kotae As String     '試験解答

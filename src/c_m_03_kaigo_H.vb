@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Partial Module c_m_03_kaigo_H
+Partial Public Module c_m_03_kaigo_H
 
     Function c_25_kaigo(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
         ' In VB.NET a single As clause applies to all three names, so i, ik and ba are all Long.
