@@ -440,7 +440,7 @@ Partial Module c_m_00_kango_
             ' therefore runs and returns "14Or": choices 1 and 4, followed by "Or". If one
             ' question mixed both marker kinds, only its "On" choices would be returned, because
             ' the second scan runs only when the first finds nothing.
-            Da(0) = "<! 1 $oNOr ->白内障" : Da(1) = "<! 2 $oFFOr ->ドライアイ" : Da(2) = "<! 3 $oFFOr ->ぶどう膜炎" : Da(3) = "<! 4 $oNOn ->アメーバ性角膜炎"
+            Da(0) = "<! 1 $oNOr ->白内障" : Da(1) = "<! 2 $oFFOr ->ドライアイ" : Da(2) = "<! 3 $oFFOr ->ぶどう膜炎" : Da(3) = "<! 4 $oNOr ->アメーバ性角膜炎"
             If com = 3 Then GoTo L0
             Kot(0) = "<! $Da 97 $am $mon 38 $Kot 4or2 $no 1097038 ->" : Kot(1) = "<! 0 ->コンタクトレンズの使用に関連して起こり得るのはどれか。"
             GoTo L0
