@@ -2069,6 +2069,12 @@ Partial Module c_m_03_kaigo_H
                 f = f + sen(i) + " <BR clear=@all@><BR>" + vbCrLf
             Next i
         End If
+        ' Footnotes follow the choices, one line each, up to the first empty bi slot.
+        For i = 0 To 9
+            If bi(i) = "" Then Exit For
+            f = f + "　" + bi(i) + vbCrLf
+            f = f + "<BR>" + vbCrLf
+        Next i
         '------------------------------------------------------------------
         f = f + "<BR>　" + vbCrLf
 
