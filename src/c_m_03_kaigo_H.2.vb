@@ -1787,7 +1787,7 @@ Partial Module c_m_03_kaigo_H
         If mm = 24118 Then
             Siken_Kubun = "総合問題(総合問題)"
             If com = 2 Then GoTo Katamari
-            mhost_d(0) = "<! $Da24 $q_ 総合問題 $w_ 総合問題 $mon 118n $Kot_ 3m ->"
+            mhost_d(0) = "<! $Da24 $q_ 総合問題 $w_ 総合問題 $mon 118n $Kot_ 2m ->"
             mhost_d(1) = "<! $u 000 ->"
             ' This two-paragraph case is repeated in 24119 and 24120, so keep all three copies
             ' identical.
