@@ -538,7 +538,7 @@ Partial Public Module c_m_00_kango_
             ww(2) = "<! 3 Off $zu -><IMG SRC=@$oi\098\098AM037_2.jpg@ align=@center@ >  "
             ww(3) = "<! 4 On $zu -><IMG SRC=@$oi\098\098AM037_3.jpg@ align=@center@ >  "
             If com = 3 Then GoTo L0
-            m(0) = "<! $Da 98 $mon 37 $Kot 3 $am ->"
+            m(0) = "<! $Da 98 $mon 37 $Kot 4 $am ->"
             m(1) = "<! 0 ->呼吸パターンを模式図で示す。過呼吸はどれか。"
             m(2) = "<! 0 $zu -><IMG SRC=@$oi\098\098AM037_B.jpg@ align=@center@ >  "
             GoTo L0
