@@ -68,6 +68,12 @@ Public Class BankTests
         Assert.Equal(page, c_m_01_kaigo.Siken_naiyo)
     End Sub
 
+    <Fact>
+    Public Sub NursePageShowsWholeNumbersAndOnlyItsOwnStem()
+        Assert.Contains("常勤換算で２.５名", Nurse(1, 1099076))
+        Assert.DoesNotContain("統合失調症", Nurse(1, 1095088))
+    End Sub
+
     <Theory>
     <InlineData(1099081, "13")>
     <InlineData(2098084, "13")>
