@@ -16,7 +16,6 @@ Partial Public Module c_m_00_kango_
         '戻り値=問題
 
         Dim i As Long
-        Dim w1 As String = "?"
         Dim msg As String
         Dim w2 As String
         Dim ww(5), m(5) As String
@@ -29,7 +28,6 @@ Partial Public Module c_m_00_kango_
         oi = System.IO.Directory.GetCurrentDirectory
 
         ' "?" is the category that mode 2 returns when no block matches mm.
-        w1 = "?"
         w2 = "?"
 
         ' Every slot starts empty. Both the answer scan and the page loops treat an empty slot as

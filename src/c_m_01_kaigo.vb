@@ -7,7 +7,6 @@ Public Module c_m_01_kaigo
     Public Siken_naiyo As String     '試験内容
     Public Siken_Kotae As String     '試験解答
     Public Siken_Kubun As String     '試験区分
-    Private ID_pr As String
 
 
     '介護
@@ -27,13 +26,7 @@ Public Module c_m_01_kaigo
         ' Returned as is when mm falls outside every session range below, so an unknown session
         ' gives "?" rather than an empty string.
         Dim vId As String = "?"
-        Dim ID_len As String
-
-        Dim Temp_q As String
         '--------------------------------------------------------------
-        Temp_q = ""
-
-        Temp_q = Temp_q.PadLeft(10, Chr(&H61))     'aCh
 
         '　c_03_kaigoが介護福祉士試験
         '===================================================================================================

@@ -8,11 +8,10 @@ Partial  Module c_m_03_kaigo_H
     ''' </summary>
     Public Function c_22_kaigo(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
 
-        Dim b, ua, ub, uc, ud, ue As Long
         ' MM_Ten(4) declares five slots, 0 through 4, one per choice; slot k holds choice k+1. In
         ' VB.NET the trailing As String applies to every name in this list, so the txt variables
         ' are strings too.
-        Dim MM_Ten(4), Mondai_Bun(16), txt0, txt1, txt2, txt3, txt4 As String
+        Dim MM_Ten(4), txt0, txt1, txt2, txt4 As String
         Const s_q As String = "?"
 
         ' Every question starts from these defaults. txt2 and txt4 start empty, so a question that
@@ -20,7 +19,6 @@ Partial  Module c_m_03_kaigo_H
         txt0 = s_q
         txt1 = s_q
         txt2 = ""
-        txt3 = s_q
         txt4 = ""
 
         ' "?" is the result whenever mm is out of range, so a caller can tell that no question was

@@ -11,7 +11,6 @@ Partial Module c_m_03_kaigo_H
     Public Function c_24_kaigo(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
 
         Dim i As Long
-        Dim M2 As Long
         Dim Siken_Kubun As String
 
         ' Each array has ten slots, 0 through 9. mhost_d holds header lines, mh_s holds question
@@ -22,9 +21,6 @@ Partial Module c_m_03_kaigo_H
 
         Dim mh_s() As String
         ReDim mh_s(9)
-
-        Dim mm_c() As String
-        ReDim mm_c(9)
 
         Dim mm_t() As String
         ReDim mm_t(9)
@@ -44,7 +40,6 @@ Partial Module c_m_03_kaigo_H
         While i <= 9
             mh_s(i) = ""
             mhost_d(i) = ""
-            mm_c(i) = ""
             mm_t(i) = ""
             mh_kuge(i) = ""
             i = i + 1
