@@ -40,7 +40,7 @@ Public Module c_m_01_kaigo
             ' 8 is label mode: the bank is called with question 2, and its text is wrapped in a
             ' heading instead of being returned directly.
             If com = 8 Then
-                vCo = c_m_03_kaigo_H.c_18_kaigo(CLng(2), mm, St)
+                vCo = c_m_03_kaigo_H.c_18_kaigo(2, mm, St)
                 ' Str puts a leading space before a non-negative number. For mm = 18120, mm Mod
                 ' 1000 is 120, which gives "第１８回 120 問 " followed by the bank's text.
                 vId = "第１８回" & Str(mm Mod 1000) & " 問 " & vCo
@@ -53,7 +53,7 @@ Public Module c_m_01_kaigo
         ElseIf (19001 <= mm) And (mm <= 19120) Then           '            ★  第19回
 
             If com = 8 Then
-                vCo = c_m_03_kaigo_H.c_19_kaigo(CLng(2), mm, St)
+                vCo = c_m_03_kaigo_H.c_19_kaigo(2, mm, St)
                 vId = "第１９回" & Str(mm Mod 1000) & " 問 " & vCo
             Else
                 vId = c_m_03_kaigo_H.c_19_kaigo(com, mm, St)
@@ -62,7 +62,7 @@ Public Module c_m_01_kaigo
         ElseIf (20001 <= mm) And (mm <= 20120) Then           '            ★  第20回
 
             If com = 8 Then
-                vCo = c_m_03_kaigo_H.c_20_kaigo(CLng(2), mm, St)
+                vCo = c_m_03_kaigo_H.c_20_kaigo(2, mm, St)
                 vId = "第２０回" & Str(mm Mod 1000) & " 問 " & vCo
             Else
                 vId = c_m_03_kaigo_H.c_20_kaigo(com, mm, St)
@@ -71,7 +71,7 @@ Public Module c_m_01_kaigo
         ElseIf (21001 <= mm) And (mm <= 21120) Then           '            ★  第21回
 
             If com = 8 Then
-                vCo = c_m_03_kaigo_H.c_21_kaigo(CLng(2), mm, St)
+                vCo = c_m_03_kaigo_H.c_21_kaigo(2, mm, St)
                 vId = "第２１回" & Str(mm Mod 1000) & " 問 " & vCo
             Else
                 vId = c_m_03_kaigo_H.c_21_kaigo(com, mm, St)
@@ -80,7 +80,7 @@ Public Module c_m_01_kaigo
         ElseIf (22001 <= mm) And (mm <= 22120) Then           '            ★  第22回
 
             If com = 8 Then
-                vCo = c_m_03_kaigo_H.c_22_kaigo(CLng(2), mm, St)
+                vCo = c_m_03_kaigo_H.c_22_kaigo(2, mm, St)
                 vId = "第２２回" & Str(mm Mod 1000) & " 問 " & vCo
             Else
                 vId = c_m_03_kaigo_H.c_22_kaigo(com, mm, St)
@@ -89,7 +89,7 @@ Public Module c_m_01_kaigo
         ElseIf (23001 <= mm) And (mm <= 23120) Then           '            ★  第23回
 
             If com = 8 Then
-                vCo = c_m_03_kaigo_H.c_23_kaigo(CLng(2), mm, St)
+                vCo = c_m_03_kaigo_H.c_23_kaigo(2, mm, St)
                 vId = "第２３回" & Str(mm Mod 1000) & " 問 " & vCo
             Else
                 vId = c_m_03_kaigo_H.c_23_kaigo(com, mm, St)
@@ -98,7 +98,7 @@ Public Module c_m_01_kaigo
         ElseIf (24001 <= mm) And (mm <= 24120) Then           '            ★  第24回
 
             If com = 8 Then
-                vCo = c_m_03_kaigo_H.c_24_kaigo(CLng(2), mm, St)
+                vCo = c_m_03_kaigo_H.c_24_kaigo(2, mm, St)
                 vId = "第２４回" & Str(mm Mod 1000) & " 問 " & vCo
             Else
                 vId = c_m_03_kaigo_H.c_24_kaigo(com, mm, St)
@@ -107,7 +107,7 @@ Public Module c_m_01_kaigo
         ElseIf (25001 <= mm) And (mm <= 25120) Then           '            ★  第25回
 
             If com = 8 Then
-                vCo = c_m_03_kaigo_H.c_25_kaigo(CLng(2), mm, St)
+                vCo = c_m_03_kaigo_H.c_25_kaigo(2, mm, St)
                 vId = "第２５回" & Str(mm Mod 1000) & " 問 " & vCo
             Else
                 vId = c_m_03_kaigo_H.c_25_kaigo(com, mm, St)
