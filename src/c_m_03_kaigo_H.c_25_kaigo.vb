@@ -7,8 +7,7 @@ Partial Public Module c_m_03_kaigo_H
         ' In VB.NET a single As clause applies to all three names, so i, ik and ba are all Long.
         Dim i, ik, ba As Long
         Dim strFileName As String
-        ' Maxsel = 9 gives each array ten slots, 0 to 9. The loops below use the literal 9 rather
-        ' than Maxsel, so a different size needs those bounds changed too.
+        ' Maxsel = 9 gives each array ten slots, 0 to 9, and the loops below run up to it.
         Const Maxsel = 9
         Dim Fa(Maxsel) As String
         Dim Fa_1(Maxsel) As String, Ba_1() As String
@@ -22,7 +21,7 @@ Partial Public Module c_m_03_kaigo_H
         Dim com_s As String
         ' Every slot starts empty because the page loops stop at the first empty entry. An empty
         ' slot is what marks the end of the stem lines, the choices and the notes.
-        For i = 0 To 9
+        For i = 0 To Maxsel
             Fa_3(i) = "" : Fa(i) = "" : Fa_1(i) = "" : Ba_1(i) = "" : Fa_2(i) = ""
         Next
         ' The result is set to "?" before any check, so every early exit below returns that
@@ -1309,25 +1308,25 @@ Jump79:
         ' com value, 1 or otherwise, falls through and the result is replaced by the HTML page.
         If com = 3 Then Exit Function
         '------------------------------------
-        html1 = Chr(13) & Chr(10)
-        html1 = html1 & "<html><head><title></title></head><body>" & Chr(13) & Chr(10)
+        html1 = vbCrLf
+        html1 = html1 & "<html><head><title></title></head><body>" & vbCrLf
         ' The "@" signs in the font and style attributes become double quotes only in the final
         ' replacement, after all text has been appended.
-        html1 = html1 & "<font face=@ＭＳ ゴシック@ size=4><B><p class=MsoNormal>" & Chr(13) & Chr(10)
-        html1 = html1 & "<style type=@text/css@><!-- body {line-height : 150% ; } --></style>" & Chr(13) & Chr(10)
+        html1 = html1 & "<font face=@ＭＳ ゴシック@ size=4><B><p class=MsoNormal>" & vbCrLf
+        html1 = html1 & "<style type=@text/css@><!-- body {line-height : 150% ; } --></style>" & vbCrLf
         ' Fa(0) goes on its own line with no indent and no <BR>, unlike the stem lines that follow
         ' it.
-        html1 = html1 & Fa(0) & Chr(13) & Chr(10)
+        html1 = html1 & Fa(0) & vbCrLf
         ' Stem lines start at Fa(1) because Fa(0) was written just above without an indent. A
         ' question can use at most Fa(9).
-        For i = 1 To 9
+        For i = 1 To Maxsel
             ' Because the loop stops at the first empty slot, an empty Fa(2) would hide Fa(3) and
             ' later lines even if they were set.
             If Fa(i) = "" Then Exit For
             ' Each stem line is indented with a full-width space and ends with <BR>.
-            html1 = html1 & "　" & Fa(i) & "<BR>" & Chr(13) & Chr(10)
+            html1 = html1 & "　" & Fa(i) & "<BR>" & vbCrLf
         Next
-        html1 = html1 & "<BR>" & Chr(13) & Chr(10)
+        html1 = html1 & "<BR>" & vbCrLf
         ' Only the first choice is checked for $oi, and that one check picks the layout for all
         ' choices. Without the marker the choices go into an ordered list, which is the path every
         ' question here takes.
@@ -1335,38 +1334,38 @@ Jump79:
 
         If ba = 0 Then
 
-            html1 = html1 & "<ol>" & Chr(13) & Chr(10)
+            html1 = html1 & "<ol>" & vbCrLf
             ' Each choice becomes a list item, and the browser numbers them in array order, so
             ' Ba_1(0) shows as 1. The "$No" number inside each choice's tag is not used for the
             ' numbering.
-            For i = 0 To 9
+            For i = 0 To Maxsel
                 If Ba_1(i) = "" Then Exit For
-                html1 = html1 & "<li>　" & Ba_1(i) & Chr(13) & Chr(10)
+                html1 = html1 & "<li>　" & Ba_1(i) & vbCrLf
             Next
-            html1 = html1 & "</ol>" & Chr(13) & Chr(10)
+            html1 = html1 & "</ol>" & vbCrLf
         Else
             ' This branch begins the choices with an extra break instead of an ordered list. Each
             ' choice then gets its number on one line and its text on the next.
-            html1 = html1 & "<BR>" & Chr(13) & Chr(10)
-            For i = 0 To 9
+            html1 = html1 & "<BR>" & vbCrLf
+            For i = 0 To Maxsel
                 If Ba_1(i) = "" Then Exit For
                 ' Labels are cut from the fixed string "12345". A sixth or later choice gets an
                 ' empty label, because Mid past the end of the string returns an empty string.
-                html1 = html1 & Mid("12345", i + 1, 1) & ".　<BR>" & Chr(13) & Chr(10)
+                html1 = html1 & Mid("12345", i + 1, 1) & ".　<BR>" & vbCrLf
                 ' clear=all on the break makes the next choice start below any floating content
                 ' left from this one.
-                html1 = html1 & Ba_1(i) & " <BR clear=@all@><BR>" & Chr(13) & Chr(10)
+                html1 = html1 & Ba_1(i) & " <BR clear=@all@><BR>" & vbCrLf
             Next
         End If
         ' Notes stop at the first empty Fa_3 slot, so a question with no note adds nothing here.
-        For i = 0 To 9
+        For i = 0 To Maxsel
             If Fa_3(i) = "" Then Exit For
-            html1 = html1 & "　" & Fa_3(i) & Chr(13) & Chr(10)
-            html1 = html1 & "<BR>" & Chr(13) & Chr(10)
+            html1 = html1 & "　" & Fa_3(i) & vbCrLf
+            html1 = html1 & "<BR>" & vbCrLf
         Next
         ' A closing break and a full-width space end the visible text, after the last note.
-        html1 = html1 & "<BR>　" & Chr(13) & Chr(10)
-        html1 = html1 & "</p></B></font></body></html>" & Chr(13) & Chr(10)
+        html1 = html1 & "<BR>　" & vbCrLf
+        html1 = html1 & "</p></B></font></body></html>" & vbCrLf
         ' The $oi marker is replaced with the working directory read at the start. None of the
         ' strings set in this function contain $oi, so this step leaves the page unchanged for
         ' these questions.
