@@ -21,7 +21,7 @@ Partial Module c_m_00_kango_
 
         Dim i As Long
         Dim c As Long
-        Dim St61 As String
+        Dim path As String
         Dim moji As String
         Dim buth As String
         Dim html As String
@@ -35,7 +35,7 @@ Partial Module c_m_00_kango_
         ' directory at the moment of the call, which need not be the folder the program was
         ' started from. The path is read for every com value but is used only when a page is
         ' built.
-        St61 = System.IO.Directory.GetCurrentDirectory() '現在のディレクトリ
+        path = System.IO.Directory.GetCurrentDirectory() '現在のディレクトリ
         ' This value is what com = 2 returns for an mm that matches no branch.
         Dim Midasi As String = "?" '区分
         ' Only slots 0 to 5 are cleared. w2(6) to w2(8) stay Nothing unless a question fills them.
@@ -3086,7 +3086,7 @@ S1000:
                 ' directory>\096\096am022_0.jpg". This replacement runs before the "@"
                 ' replacement. Any "@" in the working directory path would therefore also be
                 ' turned into a quote mark.
-                html = Replace(html, "$oi", St61)
+                html = Replace(html, "$oi", path)
                 ' Attribute quotes are written as "@" in all the literals above so that they need
                 ' no doubling inside Visual Basic strings. This step turns every "@" in the page
                 ' into a double quote, including any "@" typed into question or choice text. A

@@ -14,7 +14,7 @@ Partial Module c_m_00_kango_
         ' The current directory is read once per call. Every picture path in the page is built
         ' from it, so a change of working directory before the call changes where the pictures are
         ' looked for.
-        Dim haikei As String = System.IO.Directory.GetCurrentDirectory()
+        Dim path As String = System.IO.Directory.GetCurrentDirectory()
         Dim wari As Long
         Dim w As String
         ' St1 starts as "?" but is reset to "" before the scan, so "?" never reaches the caller as
@@ -2644,7 +2644,7 @@ Partial Module c_m_00_kango_
         ' "$oi" is replaced before "@". An "@" inside the directory path itself would therefore
         ' also become a double quote in the next step. For example, "$oi\097\097am025_0.jpg"
         ' becomes "<current directory>\097\097am025_0.jpg".
-        St2 = Replace(St2, "$oi", haikei)
+        St2 = Replace(St2, "$oi", path)
         ' Every "@" in the page becomes a double quote. This includes any "@" in question or
         ' choice text, so that text cannot show a literal "@". Keeping quotes as "@" until here is
         ' what lets the tags above be written without doubled quote marks.

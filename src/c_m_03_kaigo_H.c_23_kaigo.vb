@@ -13,7 +13,7 @@ Partial Module c_m_03_kaigo_H
 
         Dim i As Long, ii As Long, ua As Long, p As Long
 
-        Dim di_f As String, front_f As String
+        Dim di_f As String, path As String
 
         Dim mon(9) As String
         Dim sen(9) As String
@@ -32,9 +32,9 @@ Partial Module c_m_03_kaigo_H
         ' returns "" because sen is empty, and HTML mode returns a page with an empty list.
         di_f = "?"
         c_23_kaigo = di_f
-        ' front_f replaces every "$oi" in the page. A path written with $oi therefore resolves
+        ' path replaces every "$oi" in the page. A path written with $oi therefore resolves
         ' against the process's working directory at the time of the call.
-        front_f = System.IO.Directory.GetCurrentDirectory
+        path = System.IO.Directory.GetCurrentDirectory
 
         '---------------------------------------１．第23回 介護福祉士国家試験問題-------------------------------------------------------
         If mm <> 23001 Then
@@ -2078,12 +2078,12 @@ Partial Module c_m_03_kaigo_H
         '------------------------------------------------------------------
         f = f + "<BR>　" + vbCrLf
 
-        ' After the closing tags, "$oi" becomes front_f and then "@" becomes a double quote, both
+        ' After the closing tags, "$oi" becomes path and then "@" becomes a double quote, both
         ' applied to the whole page.
         f = f + "</p></B></font></body></html>" + vbCrLf
 
         '**********************************************************************
-        f = Replace(f, "$oi", front_f)
+        f = Replace(f, "$oi", path)
         f = Replace(f, "@", """")
         '*******************************************************************
 
