@@ -6,7 +6,7 @@ Partial Public Module c_m_03_kaigo_H
     Function c_25_kaigo(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
         ' In VB.NET a single As clause applies to all three names, so i, ik and ba are all Long.
         Dim i, ik, ba As Long
-        Dim strFileName As String
+        Dim strKubun As String
         ' Maxsel = 9 gives each array ten slots, 0 to 9, and the loops below run up to it.
         Const Maxsel = 9
         Dim Fa(Maxsel) As String
@@ -18,7 +18,7 @@ Partial Public Module c_m_03_kaigo_H
         ReDim Ba_1(Maxsel)
         Dim strPath As String
         Dim html1 As String
-        Dim com_s As String
+        Dim strKotae As String
         ' Every slot starts empty because the page loops stop at the first empty entry. An empty
         ' slot is what marks the end of the stem lines, the choices and the notes.
         For i = 0 To Maxsel
@@ -26,8 +26,8 @@ Partial Public Module c_m_03_kaigo_H
         Next
         ' The result is set to "?" before any check, so every early exit below returns that
         ' placeholder.
-        strFileName = "?"
-        c_25_kaigo = strFileName
+        strKubun = "?"
+        c_25_kaigo = strKubun
         ' GetCurrentDirectory returns the process working directory at the time of the call, which
         ' need not be the executable's folder. It is read on every call but only used when the
         ' page is built.
@@ -39,41 +39,41 @@ Partial Public Module c_m_03_kaigo_H
         If mm < 25001 Then Exit Function
         If mm > 25120 Then Exit Function
         '----------------------------------------------------------------------
-        strFileName = "人間と社会(人間の尊厳と自立)"
+        strKubun = "人間と社会(人間の尊厳と自立)"
         ' Each subject name is assigned just before its range test, and a match jumps away with
         ' that name still set. A test moved above its own assignment would label those questions
         ' with the previous subject. This first area is two questions, 25001 and 25002.
         If mm >= 25001 And mm <= 25002 Then GoTo Jump25
         '----------------------------------------------------------------------
-        strFileName = "人間と社会(人間関係とコミュニケーション)"
+        strKubun = "人間と社会(人間関係とコミュニケーション)"
         If mm >= 25003 And mm <= 25004 Then GoTo Jump25
-        strFileName = "人間と社会(社会の理解)"
+        strKubun = "人間と社会(社会の理解)"
         ' The three 人間と社会 areas together cover 25001 to 25016, sixteen questions (2 + 2 + 12).
         If mm >= 25005 And mm <= 25016 Then GoTo Jump25
         '----------------------------------------------------------------------
-        strFileName = "介護(介護の基本)"
+        strKubun = "介護(介護の基本)"
         ' The four 介護 areas run without gaps from 25017 to 25068, 52 questions (16 + 8 + 20 + 8).
         If mm >= 25017 And mm <= 25032 Then GoTo Jump25
-        strFileName = "介護(コミュニケーション技術)"
+        strKubun = "介護(コミュニケーション技術)"
         If mm >= 25033 And mm <= 25040 Then GoTo Jump25
-        strFileName = "介護(生活支援技術)"
+        strKubun = "介護(生活支援技術)"
         If mm >= 25041 And mm <= 25060 Then GoTo Jump25
-        strFileName = "介護(介護過程)"
+        strKubun = "介護(介護過程)"
         If mm >= 25061 And mm <= 25068 Then GoTo Jump25
         '----------------------------------------------------------------------
-        strFileName = "こころとからだのしくみ(発達と老化の理解)"
+        strKubun = "こころとからだのしくみ(発達と老化の理解)"
         ' The four こころとからだのしくみ areas run from 25069 to 25108, 40 questions (8 + 10 + 10 + 12).
         If mm >= 25069 And mm <= 25076 Then GoTo Jump25
-        strFileName = "こころとからだのしくみ(認知症の理解)"
+        strKubun = "こころとからだのしくみ(認知症の理解)"
         If mm >= 25077 And mm <= 25086 Then GoTo Jump25
-        strFileName = "こころとからだのしくみ(障害の理解)"
+        strKubun = "こころとからだのしくみ(障害の理解)"
         If mm >= 25087 And mm <= 25096 Then GoTo Jump25
-        strFileName = "こころとからだのしくみ(こころとからだのしくみ)"
+        strKubun = "こころとからだのしくみ(こころとからだのしくみ)"
         If mm >= 25097 And mm <= 25108 Then GoTo Jump25
 
         ' No test follows this name, so it covers whatever got past the checks above. Given the
         ' range limits, that is 25109 to 25120, twelve questions.
-        strFileName = "総合問題(総合問題)"
+        strKubun = "総合問題(総合問題)"
         '----------------------------------------------------------------------
 Jump25:
         ' With com = 2 only the subject name is wanted. The question arrays are never filled in,
@@ -1279,31 +1279,31 @@ Jump79:
 
 25080029: '- 解答メイン
         ' Written for every in-range call whatever com is.
-        Siken_Kubun = strFileName
+        Siken_Kubun = strKubun
         ' Siken_Kubun is written on every in-range call before the mode split. So com = 2 returns
         ' here with Siken_Kotae and Siken_naiyo left as they were.
-        If com = 2 Then c_25_kaigo = strFileName : Exit Function
-        com_s = ""
+        If com = 2 Then c_25_kaigo = strKubun : Exit Function
+        strKotae = ""
         ' The answer comes only from the $On flags on the first five choices, read in order. One
         ' flagged choice gives a single digit such as "3". Two flagged choices would give "35",
         ' and none gives an empty string. The $Kon number inside Fa(0) is not read here, so it and
         ' the $On flag must be changed together or they will disagree.
         ik = InStr(Ba_1(0), "$On")
-        If ik > 0 Then com_s = com_s + "1"
+        If ik > 0 Then strKotae = strKotae + "1"
         ik = InStr(Ba_1(1), "$On")
-        If ik > 0 Then com_s = com_s + "2"
+        If ik > 0 Then strKotae = strKotae + "2"
         ik = InStr(Ba_1(2), "$On")
-        If ik > 0 Then com_s = com_s + "3"
+        If ik > 0 Then strKotae = strKotae + "3"
         ik = InStr(Ba_1(3), "$On")
-        If ik > 0 Then com_s = com_s + "4"
+        If ik > 0 Then strKotae = strKotae + "4"
         ik = InStr(Ba_1(4), "$On")
-        If ik > 0 Then com_s = com_s + "5"
+        If ik > 0 Then strKotae = strKotae + "5"
         ' For every com other than 2 the answer digits are the result at this point. They stay the
         ' result only when com is 3.
-        c_25_kaigo = com_s
+        c_25_kaigo = strKotae
         ' Siken_Kotae receives the same digits as the result, including an empty string when no
         ' choice is flagged.
-        Siken_Kotae = com_s
+        Siken_Kotae = strKotae
         ' With com = 3 the choice digits are the result and Siken_naiyo is not written. Any other
         ' com value, 1 or otherwise, falls through and the result is replaced by the HTML page.
         If com = 3 Then Exit Function
