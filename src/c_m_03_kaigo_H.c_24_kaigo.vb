@@ -961,7 +961,7 @@ Partial Module c_m_03_kaigo_H
             If com = 2 Then GoTo Katamari
             mhost_d(0) = "<! $Da24 $q_ 介護 $w_ 介護過程 $mon 063n $Kot_ 4m ->"
             mhost_d(1) = "<! $u 000 ->"
-            mh_s(0) = "<! $r 1p ->情報収集とアセスメントをする際に介護職に必要なこととして、適切でないも"
+            mh_s(0) = "<! $r 1p ->情報収集とアセスメントをする際に介護職に必要なこととして、適切でないものを一つ選びなさい。"
             mm_t(0) = "<! $No 1 $Off ->倫理観"
             mm_t(1) = "<! $No 2 $Off ->観察力"
             mm_t(2) = "<! $No 3 $Off ->推測力"
@@ -1135,7 +1135,7 @@ Partial Module c_m_03_kaigo_H
             If com = 2 Then GoTo Katamari
             mhost_d(0) = "<! $Da24 $q_ こころとからだのしくみ $w_ 発達と老化の理解 $mon 075n $Kot_ 2m ->"
             mhost_d(1) = "<! $u 000 ->"
-            mh_s(0) = "<! $r 1p ->急性心筋梗塞(acute&nbsp;myocardial&nbsp;"
+            mh_s(0) = "<! $r 1p ->急性心筋梗塞(acute&nbsp;myocardial&nbsp;infarction)の痛みに関する次の記述のうち、正しいものを一つ選びなさい。"
             mm_t(0) = "<! $No 1 $Off ->ニトログリセリンがよく効く。"
             mm_t(1) = "<! $No 2 $On ->高齢になるほど痛みを訴えない人の割合が高くなる。"
             mm_t(2) = "<! $No 3 $Off ->狭心症(angina&nbsp;pectoris)の痛みに比べて軽度なことが多い。"
@@ -1163,7 +1163,7 @@ Partial Module c_m_03_kaigo_H
             If com = 2 Then GoTo Katamari
             mhost_d(0) = "<! $Da24 $q_ こころとからだのしくみ $w_ 認知症の理解 $mon 077n $Kot_ 3m ->"
             mhost_d(1) = "<! $u 000 ->"
-            mh_s(0) = "<! $r 1p ->グループホームにおける認知症ケアに関する次の記述のうち、適切でないもの"
+            mh_s(0) = "<! $r 1p ->グループホームにおける認知症ケアに関する次の記述のうち、適切でないものを一つ選びなさい。"
             mm_t(0) = "<! $No 1 $Off ->利用者同士がなじみの関係になれることを重視する。"
             mm_t(1) = "<! $No 2 $Off ->利用者が力を発揮できる場面をつくる。"
             mm_t(2) = "<! $No 3 $On ->行動・心理症状（ＢＰＳＤ）の治療に焦点を当てる。"

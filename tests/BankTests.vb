@@ -51,6 +51,14 @@ Public Class BankTests
     End Sub
 
     <Theory>
+    <InlineData(24063)>
+    <InlineData(24075)>
+    <InlineData(24077)>
+    Public Sub Session24PageAsksItsWholeQuestion(mm As Long)
+        Assert.Contains("ものを一つ選びなさい。" & vbCrLf, c_m_01_kaigo.c_03_kaigo(1, mm, ""))
+    End Sub
+
+    <Theory>
     <InlineData(1095028, "必修問題", "3", "下図の三方活栓で", "\095\095am028_B.jpg")>
     <InlineData(1096022, "必修問題", "1", "薬事法による毒薬の表示", "\096\096am022_0.jpg")>
     <InlineData(1097025, "必修問題", "1", "感染性医療廃棄物の廃棄容器", "\097\097am025_0.jpg")>
